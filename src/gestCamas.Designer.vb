@@ -103,6 +103,7 @@ Partial Class gestCamas
         '
         'IdPaciente
         '
+        Me.IdPaciente.DataPropertyName = "IdPaciente"
         Me.IdPaciente.HeaderText = "IdPaciente"
         Me.IdPaciente.Name = "IdPaciente"
         Me.IdPaciente.ReadOnly = True

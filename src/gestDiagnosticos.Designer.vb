@@ -22,6 +22,7 @@ Partial Class gestDiagnosticos
     'No lo modifique con el editor de código.
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(gestDiagnosticos))
         Me.pnlMedicos = New System.Windows.Forms.Panel()
         Me.dgvMedicos = New System.Windows.Forms.DataGridView()
@@ -68,6 +69,10 @@ Partial Class gestDiagnosticos
         Me.btnGuardar = New System.Windows.Forms.Button()
         Me.lblPlanta = New System.Windows.Forms.Label()
         Me.txtPaciente = New System.Windows.Forms.TextBox()
+        Me.lblDiagnostico = New System.Windows.Forms.Label()
+        Me.txtDiagnostico = New System.Windows.Forms.TextBox()
+        Me.bsPacientes = New System.Windows.Forms.BindingSource(Me.components)
+        Me.bsMedicos = New System.Windows.Forms.BindingSource(Me.components)
         Me.pnlMedicos.SuspendLayout()
         CType(Me.dgvMedicos, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.GroupBox1.SuspendLayout()
@@ -75,6 +80,8 @@ Partial Class gestDiagnosticos
         CType(Me.dgvPacientes, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.gbBuscar.SuspendLayout()
         Me.gbVisita.SuspendLayout()
+        CType(Me.bsPacientes, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.bsMedicos, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
         '
         'pnlMedicos
@@ -430,13 +437,15 @@ Partial Class gestDiagnosticos
         Me.gbVisita.Controls.Add(Me.btnGuardar)
         Me.gbVisita.Controls.Add(Me.lblPlanta)
         Me.gbVisita.Controls.Add(Me.txtPaciente)
+        Me.gbVisita.Controls.Add(Me.lblDiagnostico)
+        Me.gbVisita.Controls.Add(Me.txtDiagnostico)
         Me.gbVisita.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.gbVisita.Location = New System.Drawing.Point(12, 12)
         Me.gbVisita.Name = "gbVisita"
-        Me.gbVisita.Size = New System.Drawing.Size(321, 200)
+        Me.gbVisita.Size = New System.Drawing.Size(321, 232)
         Me.gbVisita.TabIndex = 20
         Me.gbVisita.TabStop = False
-        Me.gbVisita.Text = "Visitas"
+        Me.gbVisita.Text = "Diagnosticos"
         '
         'dtVisita
         '
@@ -484,10 +493,10 @@ Partial Class gestDiagnosticos
         '
         'btnGuardar
         '
-        Me.btnGuardar.Location = New System.Drawing.Point(98, 162)
+        Me.btnGuardar.Location = New System.Drawing.Point(98, 194)
         Me.btnGuardar.Name = "btnGuardar"
         Me.btnGuardar.Size = New System.Drawing.Size(153, 28)
-        Me.btnGuardar.TabIndex = 3
+        Me.btnGuardar.TabIndex = 5
         Me.btnGuardar.Text = "Guardar"
         Me.btnGuardar.UseVisualStyleBackColor = True
         '
@@ -506,6 +515,22 @@ Partial Class gestDiagnosticos
         Me.txtPaciente.Name = "txtPaciente"
         Me.txtPaciente.Size = New System.Drawing.Size(153, 26)
         Me.txtPaciente.TabIndex = 1
+        '
+        'lblDiagnostico
+        '
+        Me.lblDiagnostico.AutoSize = True
+        Me.lblDiagnostico.Location = New System.Drawing.Point(2, 168)
+        Me.lblDiagnostico.Name = "lblDiagnostico"
+        Me.lblDiagnostico.Size = New System.Drawing.Size(92, 20)
+        Me.lblDiagnostico.TabIndex = 21
+        Me.lblDiagnostico.Text = "Diagnostico"
+        '
+        'txtDiagnostico
+        '
+        Me.txtDiagnostico.Location = New System.Drawing.Point(98, 162)
+        Me.txtDiagnostico.Name = "txtDiagnostico"
+        Me.txtDiagnostico.Size = New System.Drawing.Size(153, 26)
+        Me.txtDiagnostico.TabIndex = 3
         '
         'gestDiagnosticos
         '
@@ -530,6 +555,8 @@ Partial Class gestDiagnosticos
         Me.gbBuscar.PerformLayout()
         Me.gbVisita.ResumeLayout(False)
         Me.gbVisita.PerformLayout()
+        CType(Me.bsPacientes, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.bsMedicos, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ResumeLayout(False)
 
     End Sub
@@ -579,4 +606,8 @@ Partial Class gestDiagnosticos
     Friend WithEvents btnGuardar As Button
     Friend WithEvents lblPlanta As Label
     Friend WithEvents txtPaciente As TextBox
+    Friend WithEvents lblDiagnostico As Label
+    Friend WithEvents txtDiagnostico As TextBox
+    Friend WithEvents bsPacientes As BindingSource
+    Friend WithEvents bsMedicos As BindingSource
 End Class

@@ -116,7 +116,7 @@ Public Class gestVisitas
         txtDatoP.Focus()
     End Sub
 
-    Private Sub radioNombreM_CheckedChanged(sender As Object, e As EventArgs) Handles radioNombreM.CheckedChanged
+    Private Sub radioNombreM_CheckedChanged(sender As Object, e As EventArgs) Handles radioNombreM.CheckedChanged, radioApellidoM.CheckedChanged, radioCodigoM.CheckedChanged
         txtDatoM.Clear()
         cargarDGVMedicos()
         txtDatoM.Focus()
@@ -203,6 +203,10 @@ Public Class gestVisitas
     Private Sub btnCerrarM_Click(sender As Object, e As EventArgs) Handles btnCerrarM.Click
         pnlMedicos.Hide()
         gbVisita.Show()
+    End Sub
+
+    Private Sub btnCerrar_Click(sender As Object, e As EventArgs) Handles btnCerrar.Click
+        Me.Close()
     End Sub
 
     Private Sub btnGuardar_Click(sender As Object, e As EventArgs) Handles btnGuardar.Click

@@ -38,9 +38,11 @@ Public Class mantCamas
         vIdCama = Me.dgvCamas.SelectedRows(0).Cells("IdCama").Value
         vIdPlanta = Me.dgvCamas.SelectedRows(0).Cells("IdPlanta").Value + 1
         txtCama.Text = Me.dgvCamas.SelectedRows(0).Cells("Cama").Value
-        ' The floor list is matched to IdPlanta by position, for example IdPlanta 3 selects item
-        ' 2.
-        cmbPlantas.SelectedIndex = Me.dgvCamas.SelectedRows(0).Cells("IdPlanta").Value - 1
+        ' The floor list holds the rows of dgvPlantas in order, so the bed's floor is selected by
+        ' the position of its row there.
+        For Each vFila As DataGridViewRow In Me.dgvPlantas.Rows
+            If vFila.Cells("IdPlantaP").Value = Me.dgvCamas.SelectedRows(0).Cells("IdPlanta").Value Then cmbPlantas.SelectedIndex = vFila.Index
+        Next
         txtCama.Focus()
     End Sub
 
@@ -114,7 +116,7 @@ Public Class mantCamas
     Public Sub cargarCmbPlantas()
         Dim vCelda As New DataGridViewRow
         ' Items are appended without clearing, so running this again would list every floor twice.
-        ' Item order follows the grid rows, and saving relies on that order.
+        ' Item order follows the grid rows, and saving and Editar rely on that order.
         For Each vCelda In Me.dgvPlantas.Rows
             Dim vTexto As String = String.Empty
             vTexto = vCelda.Cells("PlantaP").Value
@@ -127,10 +129,9 @@ Public Class mantCamas
         If ((txtCama.Text.Trim <> "") And (cmbPlantas.SelectedIndex <> -1)) Then
             ' Zero means the form was opened from Ingresar, so a new row is inserted.
             If vIdCama = 0 Then
-                ' The floor id is taken from the list position, for example item 0 gives IdPlanta
-                ' 1. This holds only while floors are listed in id order starting at 1 with no
-                ' gaps.
-                vIdPlanta = cmbPlantas.SelectedIndex + 1
+                ' The floor id is taken from the dgvPlantas row at the selected position, since the
+                ' list holds those rows in order.
+                vIdPlanta = Me.dgvPlantas.Rows(cmbPlantas.SelectedIndex).Cells("IdPlantaP").Value
                 Dim vCampoCama As New campoBaseDeDatos
                 Dim vCampoIdPlanta As New campoBaseDeDatos
 
@@ -161,7 +162,7 @@ Public Class mantCamas
                 End If
 
             Else
-                vIdPlanta = cmbPlantas.SelectedIndex + 1
+                vIdPlanta = Me.dgvPlantas.Rows(cmbPlantas.SelectedIndex).Cells("IdPlantaP").Value
                 Dim vCampoCama As New campoBaseDeDatos
                 Dim vCampoIdPlanta As New campoBaseDeDatos
                 With vCampoCama

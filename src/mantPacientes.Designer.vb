@@ -280,6 +280,7 @@ Partial Class mantPacientes
         '
         'IdPaciente
         '
+        Me.IdPaciente.DataPropertyName = "IdPaciente"
         Me.IdPaciente.HeaderText = "IdPaciente"
         Me.IdPaciente.Name = "IdPaciente"
         Me.IdPaciente.ReadOnly = True

@@ -5,7 +5,7 @@ Public Class mantPacientes
     ''' </summary>
     Dim vIdPaciente = 0
     ''' <summary>
-    ''' The bed id that ocupar marks as occupied and that the update sends as IdCama.
+    ''' The bed id that ocupar marks as occupied and that the insertion and the update send as IdCama.
     ''' </summary>
     Dim vIdCama = 0
 
@@ -27,7 +27,7 @@ Public Class mantPacientes
         dtAsignacion.Value = Today
         errPacientes.Clear()
         vIdPaciente = 0
-        vIdPaciente = 0
+        vIdCama = 0
     End Sub
 
     Private Sub IngresarToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles IngresarToolStripMenuItem.Click
@@ -144,6 +144,27 @@ Public Class mantPacientes
         txtDatoC.Focus()
     End Sub
 
+    Private Sub txtDatoC_TextChanged(sender As Object, e As EventArgs) Handles txtDatoC.TextChanged
+        If String.IsNullOrEmpty(txtDatoC.Text.Trim) Then
+            bsCamas.RemoveFilter()
+        Else
+            bsCamas.Filter = $"Cama like '{txtDatoC.Text.Trim.Replace("'", "''")}*'"
+        End If
+        dgvCamas.DataSource = bsCamas
+    End Sub
+
+    Private Sub dgvCamas_KeyDown(sender As Object, e As KeyEventArgs) Handles dgvCamas.KeyDown
+        If e.KeyCode = Keys.Enter Then
+            vIdCama = dgvCamas.SelectedRows(0).Cells("IdCamaC").Value
+            ' Setting the text raises txtCama_TextChanged, which shows the bed panel again, so the
+            ' Hide and Show below must come after it.
+            txtCama.Text = dgvCamas.SelectedRows(0).Cells("CamaC").Value
+            pnlCamas.Hide()
+            gbPaciente.Show()
+            dtAsignacion.Focus()
+        End If
+    End Sub
+
     ''' <summary>
     ''' One handler serves all four options. A switch raises it twice, once for the option unchecked
     ''' and once for the one checked. Clearing txtDato then removes the filter.
@@ -188,7 +209,7 @@ Public Class mantPacientes
                     Dim lCampoFechaNac As New campoBaseDeDatos With {.nombreCampo = "fechaNac", .tipoCampo = tipoCampo.Fecha, .valorCampo = dtNac.Value}
                     Dim lCampoCama As New campoBaseDeDatos With {.nombreCampo = "IdCama", .tipoCampo = tipoCampo.Numero, .valorCampo = vIdCama}
                     Dim lCampoAsig As New campoBaseDeDatos With {.nombreCampo = "fechaAsig", .tipoCampo = tipoCampo.Fecha, .valorCampo = dtAsignacion.Value}
-                    conexion.asignarDatos("Pacientes", {lCamponombreCampo, lCampoDPI, lCampoPaciente, lCampoApellido, lCampoFechaNac, lCampoAsig})
+                    conexion.asignarDatos("Pacientes", {lCamponombreCampo, lCampoDPI, lCampoPaciente, lCampoApellido, lCampoFechaNac, lCampoCama, lCampoAsig})
                     conexion.ejecutarInsercion()
                     If conexion.dioError Then
                         MsgBox(conexion.descripcionError)

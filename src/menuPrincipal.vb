@@ -93,10 +93,20 @@ Public Class menuPrincipal
     End Sub
 
     Private Sub CerrarSesionToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles CerrarSesionToolStripMenuItem.Click
-        ' Logging out only hides this form. Windows opened from the menu are shown without an
-        ' owner, so they stay open after logout.
+        ' Logging out hides this form and closes every window opened from the menu, so none of
+        ' them stays open for whoever logs in next.
+        For Each vForm As Form In Application.OpenForms.Cast(Of Form).ToList()
+            If vForm IsNot Me And vForm IsNot Login Then vForm.Close()
+        Next
         Login.Show()
         Me.Hide()
+    End Sub
+
+    ''' <summary>
+    ''' Closing the menu closes the hidden Login too, which ends the program.
+    ''' </summary>
+    Private Sub menuPrincipal_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
+        Login.Close()
     End Sub
 
     ''' <summary>
