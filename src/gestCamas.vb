@@ -163,7 +163,8 @@ Public Class gestCamas
     End Sub
 
     Private Sub btnGuardar_Click(sender As Object, e As EventArgs) Handles btnGuardar.Click
-        If txtPaciente.Text <> "" And txtCama.Text <> "" Then
+        ' The bed counts only once it is chosen from the free-bed panel, which sets vIdCama.
+        If txtPaciente.Text <> "" And vIdCama <> 0 Then
             Dim vCampoFecha As New campoBaseDeDatos
             vCampoFecha.nombreCampo = "fechaAsig"
             vCampoFecha.tipoCampo = tipoCampo.Fecha

@@ -90,6 +90,7 @@ Public Class AsignacionesTests
                    Const vFalta = "Ingrese todos los datos requeridos"
                    Forms.menuPrincipal.CamaToolStripMenuItem.PerformClick()
                    responder(Sub() Forms.gestCamas.AsignarToolStripMenuItem.PerformClick())
+                   Forms.gestCamas.txtCama.Text = "2"
                    Assert.Equal({vFalta}, responder(Sub() Forms.gestCamas.btnGuardar.PerformClick()))
                    Assert.Equal("2,3", camasLibres())
 
