@@ -10,7 +10,7 @@ Public Class gestCamas
 
     ''' <summary>
     ''' vIdPaciente and vIdCamaActual are the patient and the bed that Asignar took from the grid;
-    ''' vIdCama is the free bed chosen for that patient.
+    ''' vIdCama is the free bed chosen for that patient, back to 0 whenever the Cama text changes.
     ''' </summary>
     Dim vIdPaciente = 0
     Dim vIdCama = 0
@@ -54,6 +54,7 @@ Public Class gestCamas
     Private Sub txtCama_TextChanged(sender As Object, e As EventArgs) Handles txtCama.TextChanged
         pnlCamas.Show()
         txtDatoC.Focus()
+        vIdCama = 0
     End Sub
 
     Private Sub dgvCamas_CellContentDoubleClick(sender As Object, e As DataGridViewCellEventArgs) Handles dgvCamas.CellContentDoubleClick
@@ -61,10 +62,12 @@ Public Class gestCamas
     End Sub
 
     Sub elegirCama()
-        vIdCama = dgvCamas.SelectedRows(0).Cells("IdCamaC").Value
-        ' Setting the text raises txtCama_TextChanged, which shows the bed panel, so the Hide comes
-        ' after it.
+        ' With a filter that leaves no beds nothing is selected, and SelectedRows(0) would throw.
+        If dgvCamas.SelectedRows.Count = 0 Then Exit Sub
+        ' Setting the text raises txtCama_TextChanged, which clears vIdCama and shows the bed
+        ' panel, so the id and the Hide come after it.
         txtCama.Text = dgvCamas.SelectedRows(0).Cells("CamaC").Value
+        vIdCama = dgvCamas.SelectedRows(0).Cells("IdCamaC").Value
         pnlCamas.Hide()
         btnGuardar.Focus()
     End Sub
@@ -142,24 +145,6 @@ Public Class gestCamas
             cargarDGVCamas()
             MsgBox(vMensaje, vbInformation + vbOKOnly, "Valle de Dalranex - Gestion de camas")
         End If
-    End Sub
-
-    Sub marcarCama(vId, vOcupada)
-        Dim campo(0) As campoBaseDeDatos
-        campo(0) = New campoBaseDeDatos
-        campo(0).nombreCampo = "Ocupada"
-        campo(0).tipoCampo = tipoCampo.SiNo
-        campo(0).valorCampo = vOcupada
-
-        Dim condicion(0) As condicionBaseDeDatos
-        condicion(0) = New condicionBaseDeDatos
-        condicion(0).nombreCampo = "IdCama"
-        condicion(0).tipoCampo = tipoCampo.Numero
-        condicion(0).valorCampo = vId
-
-        conexion.asignarCondiciones(condicion)
-        conexion.asignarDatos("Camas", campo)
-        conexion.ejecutarModificacion()
     End Sub
 
     Private Sub btnGuardar_Click(sender As Object, e As EventArgs) Handles btnGuardar.Click

@@ -5,7 +5,8 @@ Imports libreriaIEACLA
 ''' </summary>
 Public Class gestDiagnosticos
     ''' <summary>
-    ''' Both ids start at 0 and change only when Enter is pressed on a grid row.
+    ''' Both ids start at 0, take the row on which Enter is pressed in a grid, and go back to 0
+    ''' whenever the text of their box changes.
     ''' </summary>
     Dim vIdPaciente = 0
     Dim vIdMedico = 0
@@ -74,6 +75,7 @@ Public Class gestDiagnosticos
         pnlPacientes.Location = New Point(12, 12)
         pnlPacientes.Show()
         txtDatoP.Focus()
+        vIdPaciente = 0
     End Sub
 
     Private Sub txtMedico_TextChanged(sender As Object, e As EventArgs) Handles txtMedico.TextChanged
@@ -81,13 +83,17 @@ Public Class gestDiagnosticos
         pnlMedicos.Location = New Point(12, 12)
         pnlMedicos.Show()
         txtDatoM.Focus()
+        vIdMedico = 0
     End Sub
 
     Private Sub dgvPacientes_KeyDown(sender As Object, e As KeyEventArgs) Handles dgvPacientes.KeyDown
+        ' With a filter that leaves no rows nothing is selected, and SelectedRows(0) would throw.
+        If dgvPacientes.SelectedRows.Count = 0 Then Exit Sub
         If e.KeyCode = Keys.Enter Then
-            vIdPaciente = dgvPacientes.SelectedRows(0).Cells.Item("IdPaciente").Value
-            ' Setting the text reopens pnlPacientes, so the Hide and Show below come after it.
+            ' Setting the text clears vIdPaciente and reopens pnlPacientes, so the id and the Hide
+            ' and Show below come after it.
             txtPaciente.Text = dgvPacientes.SelectedRows(0).Cells.Item("NombreP").Value + " " + dgvPacientes.SelectedRows(0).Cells.Item("ApellidosP").Value
+            vIdPaciente = dgvPacientes.SelectedRows(0).Cells.Item("IdPaciente").Value
             pnlPacientes.Hide()
             gbVisita.Show()
             txtMedico.Focus()
@@ -99,9 +105,10 @@ Public Class gestDiagnosticos
     End Sub
 
     Private Sub dgvMedicos_KeyDown(sender As Object, e As KeyEventArgs) Handles dgvMedicos.KeyDown
+        If dgvMedicos.SelectedRows.Count = 0 Then Exit Sub
         If e.KeyCode = Keys.Enter Then
-            vIdMedico = dgvMedicos.SelectedRows(0).Cells.Item("IdMedico").Value
             txtMedico.Text = dgvMedicos.SelectedRows(0).Cells.Item("NombreM").Value + " " + dgvMedicos.SelectedRows(0).Cells.Item("ApellidosM").Value
+            vIdMedico = dgvMedicos.SelectedRows(0).Cells.Item("IdMedico").Value
             pnlMedicos.Hide()
             gbVisita.Show()
             txtDiagnostico.Focus()
@@ -139,7 +146,7 @@ Public Class gestDiagnosticos
     End Sub
 
     Private Sub btnGuardar_Click(sender As Object, e As EventArgs) Handles btnGuardar.Click
-        If txtPaciente.Text <> "" And txtMedico.Text <> "" And txtDiagnostico.Text <> "" Then
+        If txtPaciente.Text <> "" And txtMedico.Text <> "" And txtDiagnostico.Text <> "" And vIdPaciente <> 0 And vIdMedico <> 0 Then
             Dim pNewFecha As New campoBaseDeDatos With {.nombreCampo = "fechaHora", .tipoCampo = tipoCampo.Fecha, .valorCampo = dtVisita.Value}
             Dim pNewIdPaciente As New campoBaseDeDatos With {.nombreCampo = "IdPaciente", .tipoCampo = tipoCampo.Numero, .valorCampo = vIdPaciente}
             Dim pNewIdMedico As New campoBaseDeDatos With {.nombreCampo = "IdMedico", .tipoCampo = tipoCampo.Numero, .valorCampo = vIdMedico}

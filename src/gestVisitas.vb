@@ -2,7 +2,8 @@ Imports libreriaIEACLA
 
 Public Class gestVisitas
     ''' <summary>
-    ''' Both ids start at 0 and change only when Enter is pressed on a grid row.
+    ''' Both ids start at 0, take the row on which Enter is pressed in a grid, and go back to 0
+    ''' whenever the text of their box changes.
     ''' </summary>
     Dim vIdPaciente = 0
     Dim vIdMedico = 0
@@ -131,6 +132,7 @@ Public Class gestVisitas
         pnlPacientes.Location = New Point(12, 12)
         pnlPacientes.Show()
         txtDatoP.Focus()
+        vIdPaciente = 0
     End Sub
 
     Private Sub txtMedico_TextChanged(sender As Object, e As EventArgs) Handles txtMedico.TextChanged
@@ -138,18 +140,21 @@ Public Class gestVisitas
         pnlMedicos.Location = New Point(12, 12)
         pnlMedicos.Show()
         txtDatoM.Focus()
+        vIdMedico = 0
     End Sub
 
     Private Sub dgvPacientes_KeyDown(sender As Object, e As KeyEventArgs) Handles dgvPacientes.KeyDown
+        ' With a filter that leaves no rows nothing is selected, and SelectedRows(0) would throw.
+        If dgvPacientes.SelectedRows.Count = 0 Then Exit Sub
         If e.KeyCode = Keys.Enter Then
             ' Cells are looked up by grid column name (IdPaciente, NombreP, ApellidosP), not by
             ' the field names Nombre and Apellidos. Renaming a column in the designer breaks this
             ' lookup.
-            vIdPaciente = dgvPacientes.SelectedRows(0).Cells.Item("IdPaciente").Value
-            ' Setting the text raises txtPaciente_TextChanged, which hides gbVisita and opens
-            ' pnlPacientes again. The Hide and Show below must stay after this line so the group
-            ' box ends up visible.
+            ' Setting the text raises txtPaciente_TextChanged, which clears vIdPaciente, hides
+            ' gbVisita and opens pnlPacientes again. The id and the Hide and Show below must stay
+            ' after this line so the id is kept and the group box ends up visible.
             txtPaciente.Text = dgvPacientes.SelectedRows(0).Cells.Item("NombreP").Value + " " + dgvPacientes.SelectedRows(0).Cells.Item("ApellidosP").Value
+            vIdPaciente = dgvPacientes.SelectedRows(0).Cells.Item("IdPaciente").Value
             pnlPacientes.Hide()
             gbVisita.Show()
             txtMedico.Focus()
@@ -161,11 +166,12 @@ Public Class gestVisitas
     End Sub
 
     Private Sub dgvMedicos_KeyDown(sender As Object, e As KeyEventArgs) Handles dgvMedicos.KeyDown
+        If dgvMedicos.SelectedRows.Count = 0 Then Exit Sub
         If e.KeyCode = Keys.Enter Then
-            vIdMedico = dgvMedicos.SelectedRows(0).Cells.Item("IdMedico").Value
-            ' Setting the text raises txtMedico_TextChanged and reopens pnlMedicos. The Hide and
-            ' Show below must come after it.
+            ' Setting the text raises txtMedico_TextChanged, which clears vIdMedico and reopens
+            ' pnlMedicos. The id and the Hide and Show below must come after it.
             txtMedico.Text = dgvMedicos.SelectedRows(0).Cells.Item("NombreM").Value + " " + dgvMedicos.SelectedRows(0).Cells.Item("ApellidosM").Value
+            vIdMedico = dgvMedicos.SelectedRows(0).Cells.Item("IdMedico").Value
             pnlMedicos.Hide()
             gbVisita.Show()
             ' Focus follows the entry order: date, patient, doctor, then Guardar.
@@ -193,7 +199,7 @@ Public Class gestVisitas
     End Sub
 
     ''' <summary>
-    ''' Closing without choosing leaves txtPaciente and vIdPaciente as they were.
+    ''' Closing without choosing leaves the typed text in txtPaciente and vIdPaciente at 0.
     ''' </summary>
     Private Sub btnCerrarP_Click(sender As Object, e As EventArgs) Handles btnCerrarP.Click
         pnlPacientes.Hide()
@@ -210,9 +216,9 @@ Public Class gestVisitas
     End Sub
 
     Private Sub btnGuardar_Click(sender As Object, e As EventArgs) Handles btnGuardar.Click
-        ' Only checks that both boxes hold text. The saved ids are the last ones chosen in the
-        ' grids.
-        If txtPaciente.Text <> "" And txtMedico.Text <> "" Then
+        ' Both boxes must hold a patient and a doctor chosen in the grids; typed text alone
+        ' leaves the id at 0.
+        If txtPaciente.Text <> "" And txtMedico.Text <> "" And vIdPaciente <> 0 And vIdMedico <> 0 Then
 
             Dim pNewFecha As New campoBaseDeDatos
             pNewFecha.nombreCampo = "fechaHora"

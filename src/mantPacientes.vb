@@ -8,6 +8,10 @@ Public Class mantPacientes
     ''' The bed id that ocupar marks as occupied and that the insertion and the update send as IdCama.
     ''' </summary>
     Dim vIdCama = 0
+    ''' <summary>
+    ''' The bed that the patient held when Editar took them from the grid; the update frees it.
+    ''' </summary>
+    Dim vIdCamaActual = 0
 
     Private Sub btnCerrar_Click(sender As Object, e As EventArgs) Handles btnCerrar.Click
         limpiarDatos()
@@ -28,6 +32,7 @@ Public Class mantPacientes
         errPacientes.Clear()
         vIdPaciente = 0
         vIdCama = 0
+        vIdCamaActual = 0
     End Sub
 
     Private Sub IngresarToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles IngresarToolStripMenuItem.Click
@@ -44,6 +49,7 @@ Public Class mantPacientes
 
         vIdPaciente = dgvPacientes.SelectedRows(0).Cells("IdPaciente").Value
         vIdCama = dgvPacientes.SelectedRows(0).Cells("IdCama").Value
+        vIdCamaActual = vIdCama
         txtCodigo.Text = dgvPacientes.SelectedRows(0).Cells("Codigo").Value
         txtDPI.Text = dgvPacientes.SelectedRows(0).Cells("DPI").Value
         txtNombre.Text = dgvPacientes.SelectedRows(0).Cells("Nombre").Value
@@ -60,13 +66,14 @@ Public Class mantPacientes
     Private Sub EliminarToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles EliminarToolStripMenuItem.Click
         If dgvPacientes.RowCount = 0 Then Exit Sub
         If MsgBox("¿Desea eliminar al paciente " & dgvPacientes.SelectedRows(0).Cells("Nombre").Value & " " & dgvPacientes.SelectedRows(0).Cells("Apellidos").Value & "?", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "Clínica Ejemplo - Mantenimiento de Pacientes") = MsgBoxResult.Yes Then
-            ' This is a soft delete: the row stays and Eliminado is set. The list query leaves out
-            ' deleted patients, so the row disappears on reload.
+            ' This is a soft delete: the row stays and Eliminado is set, and the patient's bed is
+            ' freed. The list query leaves out deleted patients, so the row disappears on reload.
             Dim lcamponombreCampo As New campoBaseDeDatos With {.nombreCampo = "Eliminado", .tipoCampo = tipoCampo.SiNo, .valorCampo = 1}
             Dim lcondicion As New condicionBaseDeDatos With {.nombreCampo = "IdPaciente", .tipoCampo = tipoCampo.Numero, .valorCampo = dgvPacientes.SelectedRows(0).Cells("IdPaciente").Value}
             conexion.asignarCondiciones({lcondicion})
             conexion.asignarDatos("Pacientes", {lcamponombreCampo})
             conexion.ejecutarModificacion()
+            If Not conexion.dioError Then marcarCama(dgvPacientes.SelectedRows(0).Cells("IdCama").Value, 0)
             ' On error the message is shown and the grid is left as it was.
             If conexion.dioError Then
                 MsgBox(conexion.descripcionError)
@@ -154,6 +161,8 @@ Public Class mantPacientes
     End Sub
 
     Private Sub dgvCamas_KeyDown(sender As Object, e As KeyEventArgs) Handles dgvCamas.KeyDown
+        ' With a filter that leaves no beds nothing is selected, and SelectedRows(0) would throw.
+        If dgvCamas.SelectedRows.Count = 0 Then Exit Sub
         If e.KeyCode = Keys.Enter Then
             vIdCama = dgvCamas.SelectedRows(0).Cells("IdCamaC").Value
             ' Setting the text raises txtCama_TextChanged, which shows the bed panel again, so the
@@ -194,7 +203,7 @@ Public Class mantPacientes
             ' A birth date left at Today, the value limpiarDatos sets, counts as not entered.
             If dtNac.Value = Today Then
                 errPacientes.SetError(dtNac, "Ingrese la fecha de nacimiento")
-            ElseIf Today.Year - dtNac.Value.Year < 18 Then
+            ElseIf dtNac.Value.Date > Today.AddYears(-18) Then
                 errPacientes.SetError(dtNac, "Debe ser mayor de edad")
             ElseIf txtDPI.Text.Length <> 13 Then
                 errPacientes.SetError(txtDPI, "Ingrese el DPI correctamente")
@@ -236,6 +245,8 @@ Public Class mantPacientes
                     Dim lCondicion As New condicionBaseDeDatos With {.nombreCampo = "IdPaciente", .tipoCampo = tipoCampo.Numero, .valorCampo = vIdPaciente}
                     conexion.asignarCondiciones({lCondicion})
                     conexion.ejecutarModificacion()
+                    ' The bed the patient leaves is freed before ocupar marks the chosen one.
+                    If Not conexion.dioError Then marcarCama(vIdCamaActual, 0)
                     If conexion.dioError Then
                         MsgBox(conexion.descripcionError)
                     Else

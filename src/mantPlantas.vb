@@ -142,7 +142,7 @@ Public Class mantPlantas
                 Dim vCbdNoCamas As New campoBaseDeDatos
                 vCbdNoCamas.nombreCampo = "NoCamas"
                 vCbdNoCamas.tipoCampo = tipoCampo.Numero
-                vCbdNoCamas.valorCampo = txtNoCamas.Text.Trim
+                vCbdNoCamas.valorCampo = Val(txtNoCamas.Text.Trim)
 
                 conexion.asignarDatos("Plantas", {vCdbPlanta, vCbdNoCamas})
 

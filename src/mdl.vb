@@ -1,3 +1,5 @@
+Imports libreriaIEACLA
+
 Module mdl
     Public conexion As New libreriaIEACLA.clsAccesoADatos("dbValleDeDalranex")
 
@@ -33,5 +35,26 @@ Module mdl
                 bs.DataSource = dt
             End If
         End If
+    End Sub
+
+    ''' <summary>
+    ''' Marks the bed vId as occupied (1) or free (0); the caller reads conexion.dioError.
+    ''' </summary>
+    Sub marcarCama(vId, vOcupada)
+        Dim campo(0) As campoBaseDeDatos
+        campo(0) = New campoBaseDeDatos
+        campo(0).nombreCampo = "Ocupada"
+        campo(0).tipoCampo = tipoCampo.SiNo
+        campo(0).valorCampo = vOcupada
+
+        Dim condicion(0) As condicionBaseDeDatos
+        condicion(0) = New condicionBaseDeDatos
+        condicion(0).nombreCampo = "IdCama"
+        condicion(0).tipoCampo = tipoCampo.Numero
+        condicion(0).valorCampo = vId
+
+        conexion.asignarCondiciones(condicion)
+        conexion.asignarDatos("Camas", campo)
+        conexion.ejecutarModificacion()
     End Sub
 End Module

@@ -3,10 +3,6 @@ Public Class AsignacionesTests
         "INSERT INTO Pacientes (Codigo, DPI, Nombre, Apellidos, fechaNac, IdCama, fechaAsig) VALUES ('P1', '1234567890123', 'Ana', 'Lopez', '1990-05-01 00:00:00', 1, '2026-01-01 00:00:00');" &
         "INSERT INTO Medicos (Codigo, Nombre, Apellidos) VALUES ('M2', 'Ana', 'Zapata'), ('M3', 'Beto', 'Alba'), ('M1', 'Ciro', 'Mora');"
 
-    Private Function camasLibres() As String
-        Return String.Join(",", consultar("SELECT Cama FROM Camas WHERE Ocupada = False ORDER BY Cama;").Rows.Cast(Of DataRow).Select(Function(r) r(0)))
-    End Function
-
     <Fact>
     Sub AsignarCama()
         probar(Sub()
@@ -84,7 +80,7 @@ Public Class AsignacionesTests
     End Sub
 
     <Fact>
-    Sub ConUnaCajaVaciaNadaSeGuarda()
+    Sub ConUnaCajaVaciaOSinElegirNadaSeGuarda()
         probar(Sub()
                    consultar(Datos)
                    Const vFalta = "Ingrese todos los datos requeridos"
@@ -92,11 +88,17 @@ Public Class AsignacionesTests
                    responder(Sub() Forms.gestCamas.AsignarToolStripMenuItem.PerformClick())
                    Forms.gestCamas.txtCama.Text = "2"
                    Assert.Equal({vFalta}, responder(Sub() Forms.gestCamas.btnGuardar.PerformClick()))
+                   enter(Forms.gestCamas.dgvCamas)
+                   Forms.gestCamas.txtCama.Text = "3"
+                   Assert.Equal({vFalta}, responder(Sub() Forms.gestCamas.btnGuardar.PerformClick()))
                    Assert.Equal("2,3", camasLibres())
 
                    Forms.menuPrincipal.VisitaToolStripMenuItem.PerformClick()
                    Forms.gestVisitas.txtPaciente.Text = "A"
                    enter(Forms.gestVisitas.dgvPacientes)
+                   Assert.Equal({vFalta}, responder(Sub() Forms.gestVisitas.btnGuardar.PerformClick()))
+                   Forms.gestVisitas.txtMedico.Text = "B"
+                   Forms.gestVisitas.btnCerrarM.PerformClick()
                    Assert.Equal({vFalta}, responder(Sub() Forms.gestVisitas.btnGuardar.PerformClick()))
 
                    Forms.menuPrincipal.DiagnosticosToolStripMenuItem2.PerformClick()
@@ -106,7 +108,27 @@ Public Class AsignacionesTests
                    f.txtMedico.Text = "A"
                    enter(f.dgvMedicos)
                    Assert.Equal({vFalta}, responder(Sub() f.btnGuardar.PerformClick()))
+                   f.txtDiagnostico.Text = "Gripe"
+                   f.txtPaciente.Text = "Z"
+                   f.btnCerrarP.PerformClick()
+                   Assert.Equal({vFalta}, responder(Sub() f.btnGuardar.PerformClick()))
                    Assert.Equal(0, consultar("SELECT * FROM Visitas UNION ALL SELECT IdDiagnostico, fechaHora, IdPaciente, IdMedico FROM Diagnosticos;").Rows.Count)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Sub EnterEnUnaListaVaciaNoFalla()
+        probar(Sub()
+                   consultar(Datos)
+                   For Each vMenu In {Forms.menuPrincipal.VisitaToolStripMenuItem, Forms.menuPrincipal.DiagnosticosToolStripMenuItem2, Forms.menuPrincipal.CamaToolStripMenuItem, Forms.menuPrincipal.PacientesToolStripMenuItem}
+                       vMenu.PerformClick()
+                   Next
+                   Dim v = Forms.gestVisitas, d = Forms.gestDiagnosticos
+                   For Each vLista In {(v.txtDatoP, v.dgvPacientes), (v.txtDatoM, v.dgvMedicos), (d.txtDatoP, d.dgvPacientes), (d.txtDatoM, d.dgvMedicos), (Forms.gestCamas.txtDatoC, Forms.gestCamas.dgvCamas), (Forms.mantPacientes.txtDatoC, Forms.mantPacientes.dgvCamas)}
+                       vLista.Item1.Text = "Q"
+                       Assert.Equal(0, vLista.Item2.RowCount)
+                       enter(vLista.Item2)
+                   Next
                End Sub)
     End Sub
 

@@ -75,6 +75,10 @@ Module Ayuda
         Return mdl.conexion.devolverTabla
     End Function
 
+    Function camasLibres() As String
+        Return String.Join(",", consultar("SELECT Cama FROM Camas WHERE Ocupada = False ORDER BY Cama;").Rows.Cast(Of DataRow).Select(Function(r) r(0)))
+    End Function
+
     Function columna(dgv As DataGridView, nombre As String) As String
         Return String.Join(",", dgv.Rows.Cast(Of DataGridViewRow).Select(Function(r) Convert.ToString(r.Cells(nombre).Value)))
     End Function

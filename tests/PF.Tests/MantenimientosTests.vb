@@ -144,6 +144,7 @@ Public Class MantenimientosTests
                    Assert.Equal("Anita", columna(f.dgvPacientes, "Nombre"))
                    Assert.Equal("3", columna(f.dgvPacientes, "Cama"))
                    Assert.Equal(1, consultar("SELECT * FROM Pacientes;").Rows.Count)
+                   Assert.Equal("1,2", camasLibres())
 
                    f.txtDato.Text = "X"
                    Assert.Equal("", columna(f.dgvPacientes, "Nombre"))
@@ -153,6 +154,7 @@ Public Class MantenimientosTests
 
                    responder(Sub() f.EliminarToolStripMenuItem.PerformClick())
                    Assert.Equal(0, f.dgvPacientes.RowCount)
+                   Assert.Equal("1,2,3", camasLibres())
                End Sub)
     End Sub
 
