@@ -1,4 +1,3 @@
-Imports libreriaIEACLA.Conjunto_Datos
 ''' <summary>
 ''' Each item shows the default instance of its form, so a second click reuses that same form rather
 ''' than opening another copy.
