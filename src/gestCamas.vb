@@ -25,7 +25,7 @@ Public Class gestCamas
         vIdCamaActual = 0
     End Sub
 
-    Private Sub mantAfiliados_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub gestCamas_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         cargarDGVPacientes()
         cargarDGVCamas()
     End Sub

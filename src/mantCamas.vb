@@ -92,7 +92,7 @@ Public Class mantCamas
         Me.dgvCamas.DataSource = bsCamas
     End Sub
 
-    Private Sub mantAfiliados_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub mantCamas_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' cargarCmbPlantas reads the rows of dgvPlantas, so it must run after cargarDGVPlantas.
         cargarDGVCamas()
         cargarDGVPlantas()

@@ -87,7 +87,7 @@ Public Class mantMedicos
         dgvMedicos.DataSource = bsMedicos
     End Sub
 
-    Private Sub mantAfiliados_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub mantMedicos_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         cargarDGVMedicos()
     End Sub
 

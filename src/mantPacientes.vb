@@ -111,7 +111,7 @@ Public Class mantPacientes
         End If
         dgvPacientes.DataSource = bsPacientes
     End Sub
-    Private Sub mantAfiliados_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub mantPacientes_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         cargarDGVPacientes()
         cargarDGVCamas()
     End Sub

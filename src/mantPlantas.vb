@@ -90,7 +90,7 @@ Public Class mantPlantas
 
     End Sub
 
-    Private Sub mantAfiliados_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub mantPlantas_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         cargarDGVPlanta()
     End Sub
 
