@@ -98,10 +98,9 @@ Public Class gestCamas
             Exit Sub
         End If
 
-        ' Style 36 is vbYesNo (4) plus vbQuestion (32), and the result 6 is vbYes, so only Yes
-        ' proceeds. SelectedRows.Item(0) needs a selected row; the check above covers only an
-        ' empty grid.
-        If MsgBox("¿Desea asignar una cama al paciente " & dgvPacientes.SelectedRows.Item(0).Cells("Nombre").Value & " " & dgvPacientes.SelectedRows.Item(0).Cells("Apellidos").Value & "?", 36, "Valle de Dalranex - Gestion de camas") = 6 Then
+        ' Only Yes proceeds. SelectedRows.Item(0) needs a selected row; the check above covers
+        ' only an empty grid.
+        If MsgBox("¿Desea asignar una cama al paciente " & dgvPacientes.SelectedRows.Item(0).Cells("Nombre").Value & " " & dgvPacientes.SelectedRows.Item(0).Cells("Apellidos").Value & "?", vbQuestion + vbYesNo, "Valle de Dalranex - Gestion de camas") = vbYes Then
             limpiarDatos()
             vIdPaciente = dgvPacientes.SelectedRows.Item(0).Cells("IdPaciente").Value
             vIdCamaActual = dgvPacientes.SelectedRows.Item(0).Cells("IdCama").Value
@@ -167,7 +166,7 @@ Public Class gestCamas
 
         ' Eliminar gives the patient the "alta": the bed is freed, the patient keeps no bed and
         ' fechaAlta is set to today.
-        If MsgBox("¿Desea dar de alta al paciente " & dgvPacientes.SelectedRows.Item(0).Cells("Nombre").Value & " " & dgvPacientes.SelectedRows.Item(0).Cells("Apellidos").Value & "?", 36, "Valle de Dalranex - Gestion de camas") = 6 Then
+        If MsgBox("¿Desea dar de alta al paciente " & dgvPacientes.SelectedRows.Item(0).Cells("Nombre").Value & " " & dgvPacientes.SelectedRows.Item(0).Cells("Apellidos").Value & "?", vbQuestion + vbYesNo, "Valle de Dalranex - Gestion de camas") = vbYes Then
             limpiarDatos()
             vIdPaciente = dgvPacientes.SelectedRows.Item(0).Cells("IdPaciente").Value
             vIdCamaActual = dgvPacientes.SelectedRows.Item(0).Cells("IdCama").Value
