@@ -49,18 +49,18 @@ Public Class mantMedicos
             Exit Sub
         End If
         If MsgBox("¿Desea eliminar al doctor " & dgvMedicos.SelectedRows(0).Cells("Nombre").Value & " " & dgvMedicos.SelectedRows(0).Cells("Apellidos").Value & "?", vbQuestion + vbYesNo, "Clinica Los Pinos - Mantenimiento de Medicos") = MsgBoxResult.Yes Then
-            Dim vCamposMedicos As campoBaseDeDatos = New campoBaseDeDatos
-            vCamposMedicos.nombreCampo = "Eliminado"
-            vCamposMedicos.tipoCampo = tipoCampo.SiNo
+            Dim vCampoEliminado As campoBaseDeDatos = New campoBaseDeDatos
+            vCampoEliminado.nombreCampo = "Eliminado"
+            vCampoEliminado.tipoCampo = tipoCampo.SiNo
             ' This is a soft delete: the row stays in Medicos with Eliminado set, and IdMedico
             ' picks the row.
-            vCamposMedicos.valorCampo = 1
+            vCampoEliminado.valorCampo = 1
             Dim vCondMedicos As condicionBaseDeDatos = New condicionBaseDeDatos
             vCondMedicos.nombreCampo = "IdMedico"
             vCondMedicos.tipoCampo = tipoCampo.Numero
             vCondMedicos.valorCampo = dgvMedicos.SelectedRows(0).Cells("IdMedico").Value
             conexion.asignarCondiciones(vCondMedicos)
-            conexion.asignarDatos("Medicos", vCamposMedicos)
+            conexion.asignarDatos("Medicos", vCampoEliminado)
             conexion.ejecutarModificacion()
             If conexion.dioError Then
                 MsgBox(conexion.descripcionError)
@@ -106,10 +106,10 @@ Public Class mantMedicos
         ' when stored.
         If txtCodigo.Text <> "" And txtNombre.Text <> "" And txtApellidos.Text <> "" Then
             If vIdMedico = 0 Then
-                Dim vCamposMedicos As campoBaseDeDatos = New campoBaseDeDatos
-                vCamposMedicos.nombreCampo = "Codigo"
-                vCamposMedicos.tipoCampo = tipoCampo.Texto
-                vCamposMedicos.valorCampo = txtCodigo.Text.Trim
+                Dim vCampoCodigo As campoBaseDeDatos = New campoBaseDeDatos
+                vCampoCodigo.nombreCampo = "Codigo"
+                vCampoCodigo.tipoCampo = tipoCampo.Texto
+                vCampoCodigo.valorCampo = txtCodigo.Text.Trim
                 Dim vCampoNombre As campoBaseDeDatos = New campoBaseDeDatos
                 vCampoNombre.nombreCampo = "Nombre"
                 vCampoNombre.tipoCampo = tipoCampo.Texto
@@ -119,7 +119,7 @@ Public Class mantMedicos
                 vCampoApellido.tipoCampo = tipoCampo.Texto
                 vCampoApellido.valorCampo = txtApellidos.Text.Trim
 
-                conexion.asignarDatos("Medicos", vCamposMedicos, vCampoNombre, vCampoApellido)
+                conexion.asignarDatos("Medicos", vCampoCodigo, vCampoNombre, vCampoApellido)
                 conexion.ejecutarInsercion()
                 ' On error, the inputs and vIdMedico are kept, so the user can correct them and
                 ' save again.
@@ -133,10 +133,10 @@ Public Class mantMedicos
                     MsgBox("Datos almacenados correctamente", vbInformation, "Clinica Los Pinos - Mantenimiento de Medicos")
                 End If
             Else
-                Dim vCamposMedicos As campoBaseDeDatos = New campoBaseDeDatos
-                vCamposMedicos.nombreCampo = "Codigo"
-                vCamposMedicos.tipoCampo = tipoCampo.Texto
-                vCamposMedicos.valorCampo = txtCodigo.Text.Trim
+                Dim vCampoCodigo As campoBaseDeDatos = New campoBaseDeDatos
+                vCampoCodigo.nombreCampo = "Codigo"
+                vCampoCodigo.tipoCampo = tipoCampo.Texto
+                vCampoCodigo.valorCampo = txtCodigo.Text.Trim
                 Dim vCampoNombre As campoBaseDeDatos = New campoBaseDeDatos
                 vCampoNombre.nombreCampo = "Nombre"
                 vCampoNombre.tipoCampo = tipoCampo.Texto
@@ -146,7 +146,7 @@ Public Class mantMedicos
                 vCampoApellidos.tipoCampo = tipoCampo.Texto
                 vCampoApellidos.valorCampo = txtApellidos.Text.Trim
 
-                conexion.asignarDatos("Medicos", vCamposMedicos, vCampoNombre, vCampoApellidos)
+                conexion.asignarDatos("Medicos", vCampoCodigo, vCampoNombre, vCampoApellidos)
                 Dim vCondMedicos As condicionBaseDeDatos = New condicionBaseDeDatos
                 vCondMedicos.nombreCampo = "IdMedico"
                 vCondMedicos.tipoCampo = tipoCampo.Numero

@@ -68,10 +68,10 @@ Public Class mantPacientes
         If MsgBox("¿Desea eliminar al paciente " & dgvPacientes.SelectedRows(0).Cells("Nombre").Value & " " & dgvPacientes.SelectedRows(0).Cells("Apellidos").Value & "?", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "Clínica Ejemplo - Mantenimiento de Pacientes") = MsgBoxResult.Yes Then
             ' This is a soft delete: the row stays and Eliminado is set, and the patient's bed is
             ' freed. The list query leaves out deleted patients, so the row disappears on reload.
-            Dim lcamponombreCampo As New campoBaseDeDatos With {.nombreCampo = "Eliminado", .tipoCampo = tipoCampo.SiNo, .valorCampo = 1}
-            Dim lcondicion As New condicionBaseDeDatos With {.nombreCampo = "IdPaciente", .tipoCampo = tipoCampo.Numero, .valorCampo = dgvPacientes.SelectedRows(0).Cells("IdPaciente").Value}
-            conexion.asignarCondiciones({lcondicion})
-            conexion.asignarDatos("Pacientes", {lcamponombreCampo})
+            Dim lCampoEliminado As New campoBaseDeDatos With {.nombreCampo = "Eliminado", .tipoCampo = tipoCampo.SiNo, .valorCampo = 1}
+            Dim lCondicion As New condicionBaseDeDatos With {.nombreCampo = "IdPaciente", .tipoCampo = tipoCampo.Numero, .valorCampo = dgvPacientes.SelectedRows(0).Cells("IdPaciente").Value}
+            conexion.asignarCondiciones({lCondicion})
+            conexion.asignarDatos("Pacientes", {lCampoEliminado})
             conexion.ejecutarModificacion()
             If Not conexion.dioError Then marcarCama(dgvPacientes.SelectedRows(0).Cells("IdCama").Value, 0)
             ' On error the message is shown and the grid is left as it was.
@@ -185,10 +185,10 @@ Public Class mantPacientes
     End Sub
 
     Sub ocupar()
-        Dim lCamponombreCampo As New campoBaseDeDatos With {.nombreCampo = "Ocupada", .tipoCampo = tipoCampo.SiNo, .valorCampo = 1}
+        Dim lCampoOcupada As New campoBaseDeDatos With {.nombreCampo = "Ocupada", .tipoCampo = tipoCampo.SiNo, .valorCampo = 1}
         Dim lCondicion As New condicionBaseDeDatos With {.nombreCampo = "IdCama", .tipoCampo = tipoCampo.Numero, .valorCampo = vIdCama}
         conexion.asignarCondiciones({lCondicion})
-        conexion.asignarDatos("Camas", {lCamponombreCampo})
+        conexion.asignarDatos("Camas", {lCampoOcupada})
         conexion.ejecutarModificacion()
         If conexion.dioError Then
             MsgBox(conexion.descripcionError)
@@ -211,14 +211,14 @@ Public Class mantPacientes
                 ' Zero means a new patient and leads to an insert. Any other value updates the row
                 ' with that IdPaciente.
                 If vIdPaciente = 0 Then
-                    Dim lCamponombreCampo As New campoBaseDeDatos With {.nombreCampo = "Codigo", .tipoCampo = tipoCampo.Texto, .valorCampo = txtCodigo.Text.Trim}
+                    Dim lCampoCodigo As New campoBaseDeDatos With {.nombreCampo = "Codigo", .tipoCampo = tipoCampo.Texto, .valorCampo = txtCodigo.Text.Trim}
                     Dim lCampoDPI As New campoBaseDeDatos With {.nombreCampo = "DPI", .tipoCampo = tipoCampo.Numero, .valorCampo = txtDPI.Text.Trim}
-                    Dim lCampoPaciente As New campoBaseDeDatos With {.nombreCampo = "Nombre", .tipoCampo = tipoCampo.Texto, .valorCampo = txtNombre.Text.Trim}
+                    Dim lCampoNombre As New campoBaseDeDatos With {.nombreCampo = "Nombre", .tipoCampo = tipoCampo.Texto, .valorCampo = txtNombre.Text.Trim}
                     Dim lCampoApellido As New campoBaseDeDatos With {.nombreCampo = "Apellidos", .tipoCampo = tipoCampo.Texto, .valorCampo = txtApellidos.Text.Trim}
                     Dim lCampoFechaNac As New campoBaseDeDatos With {.nombreCampo = "fechaNac", .tipoCampo = tipoCampo.Fecha, .valorCampo = dtNac.Value}
                     Dim lCampoCama As New campoBaseDeDatos With {.nombreCampo = "IdCama", .tipoCampo = tipoCampo.Numero, .valorCampo = vIdCama}
                     Dim lCampoAsig As New campoBaseDeDatos With {.nombreCampo = "fechaAsig", .tipoCampo = tipoCampo.Fecha, .valorCampo = dtAsignacion.Value}
-                    conexion.asignarDatos("Pacientes", {lCamponombreCampo, lCampoDPI, lCampoPaciente, lCampoApellido, lCampoFechaNac, lCampoCama, lCampoAsig})
+                    conexion.asignarDatos("Pacientes", {lCampoCodigo, lCampoDPI, lCampoNombre, lCampoApellido, lCampoFechaNac, lCampoCama, lCampoAsig})
                     conexion.ejecutarInsercion()
                     If conexion.dioError Then
                         MsgBox(conexion.descripcionError)
@@ -234,14 +234,14 @@ Public Class mantPacientes
                         MsgBox("Datos guardados correctamente", MsgBoxStyle.Information, "Clínica Ejemplo - Mantenimiento de Pacientes")
                     End If
                 Else
-                    Dim lCamponombreCampo As New campoBaseDeDatos With {.nombreCampo = "Codigo", .tipoCampo = tipoCampo.Texto, .valorCampo = txtCodigo.Text.Trim}
+                    Dim lCampoCodigo As New campoBaseDeDatos With {.nombreCampo = "Codigo", .tipoCampo = tipoCampo.Texto, .valorCampo = txtCodigo.Text.Trim}
                     Dim lCampoDPI As New campoBaseDeDatos With {.nombreCampo = "DPI", .tipoCampo = tipoCampo.Numero, .valorCampo = txtDPI.Text.Trim}
-                    Dim lCampoPaciente As New campoBaseDeDatos With {.nombreCampo = "Nombre", .tipoCampo = tipoCampo.Texto, .valorCampo = txtNombre.Text.Trim}
+                    Dim lCampoNombre As New campoBaseDeDatos With {.nombreCampo = "Nombre", .tipoCampo = tipoCampo.Texto, .valorCampo = txtNombre.Text.Trim}
                     Dim lCampoApellido As New campoBaseDeDatos With {.nombreCampo = "Apellidos", .tipoCampo = tipoCampo.Texto, .valorCampo = txtApellidos.Text.Trim}
                     Dim lCampoFechaNac As New campoBaseDeDatos With {.nombreCampo = "fechaNac", .tipoCampo = tipoCampo.Fecha, .valorCampo = dtNac.Value}
                     Dim lCampoCama As New campoBaseDeDatos With {.nombreCampo = "IdCama", .tipoCampo = tipoCampo.Numero, .valorCampo = vIdCama}
                     Dim lCampoAsig As New campoBaseDeDatos With {.nombreCampo = "fechaAsig", .tipoCampo = tipoCampo.Fecha, .valorCampo = dtAsignacion.Value}
-                    conexion.asignarDatos("Pacientes", {lCamponombreCampo, lCampoDPI, lCampoPaciente, lCampoApellido, lCampoFechaNac, lCampoCama, lCampoAsig})
+                    conexion.asignarDatos("Pacientes", {lCampoCodigo, lCampoDPI, lCampoNombre, lCampoApellido, lCampoFechaNac, lCampoCama, lCampoAsig})
                     Dim lCondicion As New condicionBaseDeDatos With {.nombreCampo = "IdPaciente", .tipoCampo = tipoCampo.Numero, .valorCampo = vIdPaciente}
                     conexion.asignarCondiciones({lCondicion})
                     conexion.ejecutarModificacion()

@@ -134,17 +134,17 @@ Public Class mantPlantas
                 End If
             Else
                 'modificar 
-                Dim vCdbPlanta As New campoBaseDeDatos
-                vCdbPlanta.nombreCampo = "Planta"
-                vCdbPlanta.tipoCampo = tipoCampo.Texto
-                vCdbPlanta.valorCampo = txtPlanta.Text.Trim
+                Dim vCbdPlanta As New campoBaseDeDatos
+                vCbdPlanta.nombreCampo = "Planta"
+                vCbdPlanta.tipoCampo = tipoCampo.Texto
+                vCbdPlanta.valorCampo = txtPlanta.Text.Trim
 
                 Dim vCbdNoCamas As New campoBaseDeDatos
                 vCbdNoCamas.nombreCampo = "NoCamas"
                 vCbdNoCamas.tipoCampo = tipoCampo.Numero
                 vCbdNoCamas.valorCampo = Val(txtNoCamas.Text.Trim)
 
-                conexion.asignarDatos("Plantas", {vCdbPlanta, vCbdNoCamas})
+                conexion.asignarDatos("Plantas", {vCbdPlanta, vCbdNoCamas})
 
                 Dim vCondId As New condicionBaseDeDatos
                 vCondId.nombreCampo = "IdPlanta"
