@@ -58,48 +58,34 @@ Public Class gestVisitas
 
     Private Sub txtDatoP_TextChanged(sender As Object, e As EventArgs) Handles txtDatoP.TextChanged
         ' Empty or all-blank input shows every loaded row.
-        If String.IsNullOrEmpty((txtDatoP.Text.Trim)) Then
+        If String.IsNullOrEmpty(txtDatoP.Text.Trim) Then
             bsPacientes.RemoveFilter()
         Else
             If radioNombre.Checked Then
-                Dim strFiltroPacientes As String = String.Empty
                 ' Quotes are doubled so an apostrophe in the search text does not end the filter
                 ' string. The trailing * makes it a prefix match, so "Gar" keeps "Garcia".
-                strFiltroPacientes = "Nombre like '" & txtDatoP.Text.Trim.Replace("'", "''") & "*'"
-                bsPacientes.Filter = strFiltroPacientes
+                bsPacientes.Filter = "Nombre like '" & txtDatoP.Text.Trim.Replace("'", "''") & "*'"
             ElseIf radioApellido.Checked Then
-                Dim strFiltroPacientes As String = String.Empty
-                strFiltroPacientes = "Apellidos like '" & txtDatoP.Text.Trim.Replace("'", "''") & "*'"
-                bsPacientes.Filter = strFiltroPacientes
+                bsPacientes.Filter = "Apellidos like '" & txtDatoP.Text.Trim.Replace("'", "''") & "*'"
             ElseIf radioCodigo.Checked Then
-                Dim strFiltroPacientes As String = String.Empty
-                strFiltroPacientes = "Codigo like '" & txtDatoP.Text.Trim.Replace("'", "''") & "*'"
-                bsPacientes.Filter = strFiltroPacientes
+                bsPacientes.Filter = "Codigo like '" & txtDatoP.Text.Trim.Replace("'", "''") & "*'"
             ElseIf radioDPI.Checked Then
-                Dim strFiltroPacientes As String = String.Empty
-                strFiltroPacientes = "DPI like '" & txtDatoP.Text.Trim.Replace("'", "''") & "*'"
-                bsPacientes.Filter = strFiltroPacientes
+                bsPacientes.Filter = "DPI like '" & txtDatoP.Text.Trim.Replace("'", "''") & "*'"
             End If
         End If
         dgvPacientes.DataSource = bsPacientes
     End Sub
 
     Private Sub txtDatoM_TextChanged(sender As Object, e As EventArgs) Handles txtDatoM.TextChanged
-        If String.IsNullOrEmpty((txtDatoM.Text.Trim)) Then
+        If String.IsNullOrEmpty(txtDatoM.Text.Trim) Then
             bsMedicos.RemoveFilter()
         Else
             If radioNombreM.Checked Then
-                Dim strFiltroMedicos As String = String.Empty
-                strFiltroMedicos = "Nombre like '" & txtDatoM.Text.Trim.Replace("'", "''") & "*'"
-                bsMedicos.Filter = strFiltroMedicos
+                bsMedicos.Filter = "Nombre like '" & txtDatoM.Text.Trim.Replace("'", "''") & "*'"
             ElseIf radioApellidoM.Checked Then
-                Dim strFiltroMedicos As String = String.Empty
-                strFiltroMedicos = "Apellidos like '" & txtDatoM.Text.Trim.Replace("'", "''") & "*'"
-                bsMedicos.Filter = strFiltroMedicos
+                bsMedicos.Filter = "Apellidos like '" & txtDatoM.Text.Trim.Replace("'", "''") & "*'"
             ElseIf radioCodigoM.Checked Then
-                Dim strFiltroMedicos As String = String.Empty
-                strFiltroMedicos = "Codigo like '" & txtDatoM.Text.Trim.Replace("'", "''") & "*'"
-                bsMedicos.Filter = strFiltroMedicos
+                bsMedicos.Filter = "Codigo like '" & txtDatoM.Text.Trim.Replace("'", "''") & "*'"
             End If
         End If
         dgvMedicos.DataSource = bsMedicos

@@ -83,11 +83,9 @@ Public Class mantCamas
         If String.IsNullOrEmpty(Me.txtDato.Text.Trim) Then
             Me.bsCamas.RemoveFilter()
         Else
-            Dim vFiltro As String = String.Empty
             ' This is a prefix match. For example, "12" keeps beds starting with 12. Single quotes
             ' are doubled so typed text cannot break the filter expression.
-            vFiltro = "Cama like '" & Convert.ToString(Me.txtDato.Text.Trim).Replace("'", "''") & "*'"
-            Me.bsCamas.Filter = vFiltro
+            Me.bsCamas.Filter = "Cama like '" & Me.txtDato.Text.Trim.Replace("'", "''") & "*'"
         End If
         Me.dgvCamas.DataSource = bsCamas
     End Sub
@@ -114,19 +112,18 @@ Public Class mantCamas
 
 
     Public Sub cargarCmbPlantas()
-        Dim vCelda As New DataGridViewRow
+        Dim vCelda As DataGridViewRow
         ' Items are appended without clearing, so running this again would list every floor twice.
         ' Item order follows the grid rows, and saving and Editar rely on that order.
         For Each vCelda In Me.dgvPlantas.Rows
-            Dim vTexto As String = String.Empty
-            vTexto = vCelda.Cells("PlantaP").Value
+            Dim vTexto As String = vCelda.Cells("PlantaP").Value
             cmbPlantas.Items.Add(vTexto)
         Next
     End Sub
 
     Private Sub btnGuardar_Click(sender As Object, e As EventArgs) Handles btnGuardar.Click
         ' Both a bed number and a floor are required. Nothing is saved otherwise.
-        If ((txtCama.Text.Trim <> "") And (cmbPlantas.SelectedIndex <> -1)) Then
+        If txtCama.Text.Trim <> "" And cmbPlantas.SelectedIndex <> -1 Then
             ' Zero means the form was opened from Ingresar, so a new row is inserted.
             If vIdCama = 0 Then
                 ' The floor id is taken from the dgvPlantas row at the selected position, since the

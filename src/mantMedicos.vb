@@ -78,11 +78,9 @@ Public Class mantMedicos
         If String.IsNullOrEmpty(txtDato.Text.Trim) Then
             bsMedicos.RemoveFilter()
         Else
-            Dim Expresion As String = String.Empty
             ' Apostrophes are doubled so the typed text stays inside the quoted literal, and the
             ' trailing * makes it a prefix match. For example, O'Ne becomes Nombre like 'O''Ne*'.
-            Expresion = "Nombre like '" & txtDato.Text.Trim.Replace("'", "''") & "*" & "'"
-            bsMedicos.Filter = Expresion
+            bsMedicos.Filter = "Nombre like '" & txtDato.Text.Trim.Replace("'", "''") & "*'"
         End If
         dgvMedicos.DataSource = bsMedicos
     End Sub

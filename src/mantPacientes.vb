@@ -90,23 +90,15 @@ Public Class mantPacientes
             bsPacientes.RemoveFilter()
         Else
             If radioNombre.Checked Then
-                Dim lFiltro As String = String.Empty
                 ' Quotes are doubled so an apostrophe stays inside the filter literal. The
                 ' trailing * gives a prefix match, so "Ma" matches "Maria" and "Mario".
-                lFiltro = $"Nombre like '{txtDato.Text.Trim.Replace("'", "''")}*'"
-                bsPacientes.Filter = lFiltro
+                bsPacientes.Filter = $"Nombre like '{txtDato.Text.Trim.Replace("'", "''")}*'"
             ElseIf radioApellido.Checked Then
-                Dim lFiltro As String = String.Empty
-                lFiltro = $"Apellidos like '{txtDato.Text.Trim.Replace("'", "''")}*'"
-                bsPacientes.Filter = lFiltro
+                bsPacientes.Filter = $"Apellidos like '{txtDato.Text.Trim.Replace("'", "''")}*'"
             ElseIf radioCodigo.Checked Then
-                Dim lFiltro As String = String.Empty
-                lFiltro = $"Codigo like '{txtDato.Text.Trim.Replace("'", "''")}*'"
-                bsPacientes.Filter = lFiltro
+                bsPacientes.Filter = $"Codigo like '{txtDato.Text.Trim.Replace("'", "''")}*'"
             ElseIf radioDPI.Checked Then
-                Dim lFiltro As String = String.Empty
-                lFiltro = $"DPI like '{txtDato.Text.Trim.Replace("'", "''")}*'"
-                bsPacientes.Filter = lFiltro
+                bsPacientes.Filter = $"DPI like '{txtDato.Text.Trim.Replace("'", "''")}*'"
             End If
         End If
         dgvPacientes.DataSource = bsPacientes

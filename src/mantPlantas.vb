@@ -79,12 +79,10 @@ Public Class mantPlantas
         If String.IsNullOrEmpty(txtDato.Text.Trim) Then
             bsPlantas.RemoveFilter()
         Else
-            Dim vFiltro As String = String.Empty
             ' Single quotes are doubled so the text stays inside the filter's string literal, and
             ' the trailing * makes it a prefix match. For example, O'Neil becomes Planta like
             ' 'O''Neil*'.
-            vFiltro = "Planta like '" & txtDato.Text.Trim.Replace("'", "''") & "*'"
-            bsPlantas.Filter = vFiltro
+            bsPlantas.Filter = "Planta like '" & txtDato.Text.Trim.Replace("'", "''") & "*'"
         End If
         dgvPlantas.DataSource = bsPlantas
 

@@ -18,7 +18,7 @@ Module mdl
     End Sub
 
     Public Sub cargarDGV(instruccion As String, msg As String, ByRef dgv As DataGridView, ByRef bs As BindingSource)
-        Dim dt As New DataTable
+        Dim dt As DataTable
 
         conexion.ejecutarSELECT(instruccion)
 
